@@ -8,13 +8,13 @@ Module StressColor
 
         ' The Text values are converted to numbers for these comparisons, so a blank or
         ' non-numeric field throws.
-        If DeflectionCalc.TSStrSm.Text < 240 And DeflectionCalc.NSStrSm.Text < 240 And DeflectionCalc.TSDefFm.Text < 240 And _
-            DeflectionCalc.NSDefFm.Text < 240 And DeflectionCalc.TSStrFBm.Text < 240 And DeflectionCalc.NSStrFBm.Text < 240 Then
+        If DeflectionCalc.TSStrSm.Text < 240 And DeflectionCalc.NSStrSm.Text < 240 And DeflectionCalc.TSStrFm.Text < 240 And _
+            DeflectionCalc.NSStrFm.Text < 240 And DeflectionCalc.TSStrFBm.Text < 240 And DeflectionCalc.NSStrFBm.Text < 240 Then
             DeflectionCalc.GoodStr.Visible = True
             DeflectionCalc.BadStr.Visible = False
         End If
-        If DeflectionCalc.TSStrSm.Text > 240 Or DeflectionCalc.NSStrSm.Text > 240 Or DeflectionCalc.TSDefFm.Text > 240 Or _
-            DeflectionCalc.NSDefFm.Text > 240 Or DeflectionCalc.TSStrFBm.Text > 240 Or DeflectionCalc.NSStrFBm.Text > 240 Then
+        If DeflectionCalc.TSStrSm.Text > 240 Or DeflectionCalc.NSStrSm.Text > 240 Or DeflectionCalc.TSStrFm.Text > 240 Or _
+            DeflectionCalc.NSStrFm.Text > 240 Or DeflectionCalc.TSStrFBm.Text > 240 Or DeflectionCalc.NSStrFBm.Text > 240 Then
             DeflectionCalc.GoodStr.Visible = False
             DeflectionCalc.BadStr.Visible = True
         End If
