@@ -43,6 +43,9 @@ Public Class DeflectionCalc
         ProfileCalcs.ProfileUnitofMeasure()
         TotalWeight.Text = ProWeightmm.Text * 0.001 * LengthProm.Text * 9.81
         TotalWeightStr.Text = ProWeightmm.Text * 0.001 * 9.81
+        If ULoad.Text <> "" And ULoadUOM.Text <> "" Then
+            ULoadNm.Text = ULoadtoN.Text * LengthProm.Text
+        End If
         If CLoad.Text <> "" And CLoadUOM.Text <> "" Then
             DeflectionSupported.SupportLoadDeflect()
             DeflectionFixed.FixedLoadDeflect()
@@ -79,6 +82,9 @@ Public Class DeflectionCalc
             If ProUOM.Text <> "" Then
                 TotalWeight.Text = ProWeightmm.Text * 0.001 * LengthProm.Text * 9.81 'Profile Weight to Newtons
                 TotalWeightStr.Text = ProWeightmm.Text * 0.001 * 9.81
+            End If
+            If ULoad.Text <> "" And ULoadUOM.Text <> "" Then
+                ULoadNm.Text = ULoadtoN.Text * LengthProm.Text
             End If
             If CLoad.Text <> "" And CLoadUOM.Text <> "" Then
                 DeflectionSupported.SupportLoadDeflect()
