@@ -26,7 +26,7 @@ Module DeflectionFixed
         If (DeflectionCalc.ULoadNm.Text <> "") Then
             ' ULoadNm is the whole uniform load, so like self-weight it takes the cube of the
             ' length. Both share the 560000 divisor. The result is rounded to 2 places.
-            DeflectionCalc.TSFixedUniDefm.Text = FormatNumber((DeflectionCalc.ULoadNm.Text * DeflectionCalc.LengthProm.Text * DeflectionCalc.LengthProm.Text * DeflectionCalc.LengthProm.Text) / (560000 * DeflectionCalc.TS_MOI_mm.Text * 10000), 2)
+            DeflectionCalc.TSFixedUniDefm.Text = FormatNumber((DeflectionCalc.ULoadNm.Text * DeflectionCalc.LengthProm.Text * DeflectionCalc.LengthProm.Text * DeflectionCalc.LengthProm.Text) / (560000 * DeflectionCalc.TS_MOI_mm.Text * 10000), 2, , , TriState.False)
 
         End If
 
@@ -59,7 +59,7 @@ Module DeflectionFixed
 
 
             If (DeflectionCalc.ULoadNm.Text <> "") Then
-                DeflectionCalc.NSFixedUniDefm.Text = FormatNumber((DeflectionCalc.ULoadNm.Text * DeflectionCalc.LengthProm.Text * DeflectionCalc.LengthProm.Text * DeflectionCalc.LengthProm.Text) / (560000 * DeflectionCalc.NS_MOI_mm.Text * 10000), 2)
+                DeflectionCalc.NSFixedUniDefm.Text = FormatNumber((DeflectionCalc.ULoadNm.Text * DeflectionCalc.LengthProm.Text * DeflectionCalc.LengthProm.Text * DeflectionCalc.LengthProm.Text) / (560000 * DeflectionCalc.NS_MOI_mm.Text * 10000), 2, , , TriState.False)
             End If
 
             DeflectionCalc.NSDefFm.Text = FormatNumber(Val(DeflectionCalc.NSFixedConDefm.Text) + Val(DeflectionCalc.NSBeamFixDefm.Text) + Val(DeflectionCalc.NSFixedUniDefm.Text), 2)

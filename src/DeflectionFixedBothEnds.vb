@@ -25,7 +25,7 @@ Module DeflectionFixedBothEnds
         If (DeflectionCalc.ULoadNm.Text <> "") Then
             ' Rounded to 2 places, while the point-load and self-weight terms stay unrounded until
             ' they are summed.
-            DeflectionCalc.TSFixedBUniDefm.Text = FormatNumber((DeflectionCalc.ULoadNm.Text * DeflectionCalc.LengthProm.Text * DeflectionCalc.LengthProm.Text * DeflectionCalc.LengthProm.Text) / (26880000 * DeflectionCalc.TS_MOI_mm.Text * 10000), 2)
+            DeflectionCalc.TSFixedBUniDefm.Text = FormatNumber((DeflectionCalc.ULoadNm.Text * DeflectionCalc.LengthProm.Text * DeflectionCalc.LengthProm.Text * DeflectionCalc.LengthProm.Text) / (26880000 * DeflectionCalc.TS_MOI_mm.Text * 10000), 2, , , TriState.False)
 
         End If
 
@@ -58,7 +58,7 @@ Module DeflectionFixedBothEnds
 
 
             If (DeflectionCalc.ULoadNm.Text <> "") Then
-                DeflectionCalc.NSFixedBUniDefm.Text = FormatNumber((DeflectionCalc.ULoadNm.Text * DeflectionCalc.LengthProm.Text * DeflectionCalc.LengthProm.Text * DeflectionCalc.LengthProm.Text) / (26880000 * DeflectionCalc.NS_MOI_mm.Text * 10000), 2)
+                DeflectionCalc.NSFixedBUniDefm.Text = FormatNumber((DeflectionCalc.ULoadNm.Text * DeflectionCalc.LengthProm.Text * DeflectionCalc.LengthProm.Text * DeflectionCalc.LengthProm.Text) / (26880000 * DeflectionCalc.NS_MOI_mm.Text * 10000), 2, , , TriState.False)
             End If
 
             DeflectionCalc.NSDefFBm.Text = FormatNumber(Val(DeflectionCalc.NSFixedBConDefm.Text) + Val(DeflectionCalc.NSBeamFixBDefm.Text) + Val(DeflectionCalc.NSFixedBUniDefm.Text), 2)

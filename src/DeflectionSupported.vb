@@ -38,15 +38,15 @@ Module DeflectionSupported
             If DeflectionCalc.CLoadN.Text <> "" Then
                 ' Here each part is rounded to 2 places before summing, so the NS total may differ
                 ' in the last place from the TS one.
-                DeflectionCalc.NSSupportConDefm.Text = FormatNumber((CDbl(DeflectionCalc.CLoadN.Text) * CDbl(DeflectionCalc.LengthProm.Text) * CDbl(DeflectionCalc.LengthProm.Text) * CDbl(DeflectionCalc.LengthProm.Text) / (3360000 * CDbl(DeflectionCalc.NS_MOI_mm.Text) * 10000)), 2)
+                DeflectionCalc.NSSupportConDefm.Text = FormatNumber((CDbl(DeflectionCalc.CLoadN.Text) * CDbl(DeflectionCalc.LengthProm.Text) * CDbl(DeflectionCalc.LengthProm.Text) * CDbl(DeflectionCalc.LengthProm.Text) / (3360000 * CDbl(DeflectionCalc.NS_MOI_mm.Text) * 10000)), 2, , , TriState.False)
             End If
 
             '####### This section performs the calculation for the beam load: 5wL^4/384EI
-            DeflectionCalc.NSBeamDefm.Text = FormatNumber(0.013020833333333334 * (CDbl(DeflectionCalc.TotalWeight.Text) * CDbl(DeflectionCalc.LengthProm.Text) * CDbl(DeflectionCalc.LengthProm.Text) * CDbl(DeflectionCalc.LengthProm.Text)) / (70000 * CDbl(DeflectionCalc.NS_MOI_mm.Text) * 10000), 2)
+            DeflectionCalc.NSBeamDefm.Text = FormatNumber(0.013020833333333334 * (CDbl(DeflectionCalc.TotalWeight.Text) * CDbl(DeflectionCalc.LengthProm.Text) * CDbl(DeflectionCalc.LengthProm.Text) * CDbl(DeflectionCalc.LengthProm.Text)) / (70000 * CDbl(DeflectionCalc.NS_MOI_mm.Text) * 10000), 2, , , TriState.False)
 
             '####### This section performs the calculation for the uniform load: 5wL^4/384EI
             If DeflectionCalc.ULoadtoN.Text <> "" Then
-                DeflectionCalc.NSSupportUniDefm.Text = FormatNumber(0.013020833333333334 * (CDbl(DeflectionCalc.ULoadNm.Text) * CDbl(DeflectionCalc.LengthProm.Text) * CDbl(DeflectionCalc.LengthProm.Text) * CDbl(DeflectionCalc.LengthProm.Text)) / (70000 * CDbl(DeflectionCalc.NS_MOI_mm.Text) * 10000), 2)
+                DeflectionCalc.NSSupportUniDefm.Text = FormatNumber(0.013020833333333334 * (CDbl(DeflectionCalc.ULoadNm.Text) * CDbl(DeflectionCalc.LengthProm.Text) * CDbl(DeflectionCalc.LengthProm.Text) * CDbl(DeflectionCalc.LengthProm.Text)) / (70000 * CDbl(DeflectionCalc.NS_MOI_mm.Text) * 10000), 2, , , TriState.False)
             End If
 
             '####### Calculator for final deflection in millimeters########
