@@ -41,9 +41,9 @@ Module DeflectionFixedBothEnds
 
         DeflectionCalc.CombineTFB.Text = DeflectionCalc.TSDefFBm.Text & " [" & DeflectionCalc.TSDefFBi.Text & "]"
 
-        ' NS results are recalculated only when its inertia, the point load and the length are all
-        ' filled. Otherwise its boxes keep their earlier values.
-        If (DeflectionCalc.NS_MOI_mm.Text <> "") And (DeflectionCalc.CLoadN.Text <> "") And (DeflectionCalc.LengthProm.Text <> "") Then
+        ' NS results are recalculated only when its inertia and the length are both filled.
+        ' Otherwise its boxes keep their earlier values.
+        If (DeflectionCalc.NS_MOI_mm.Text <> "") And (DeflectionCalc.LengthProm.Text <> "") Then
 
             'LOAD
 

@@ -1,7 +1,7 @@
 Module DeflectionSupported
 
     ''' <summary>
-    ''' Fills the TS results, then the NS results only when NS_MOI_mm, CLoadN and LengthProm are all
+    ''' Fills the TS results, then the NS results only when NS_MOI_mm and LengthProm are both
     ''' filled; otherwise the NS boxes keep earlier values. LengthProm, TotalWeight and TS_MOI_mm
     ''' must hold numbers or CDbl throws.
     ''' </summary>
@@ -32,7 +32,7 @@ Module DeflectionSupported
         DeflectionCalc.CombineTS.Text = DeflectionCalc.TSDefSm.Text & " " & "[" & DeflectionCalc.TSDefSi.Text & "]"
 
         '####### if statements to calculate either one of these three loads ##############################################################
-        If DeflectionCalc.NS_MOI_mm.Text <> "" AndAlso (DeflectionCalc.CLoadN.Text <> "" And DeflectionCalc.LengthProm.Text <> "") Then
+        If DeflectionCalc.NS_MOI_mm.Text <> "" AndAlso DeflectionCalc.LengthProm.Text <> "" Then
 
             '####### This section performs the calculation for the support load: PL^3/48EI
             If DeflectionCalc.CLoadN.Text <> "" Then

@@ -23,7 +23,7 @@ Module StressFixed
         DeflectionCalc.CombineStrTF.Text = DeflectionCalc.TSStrFm.Text & " [" & DeflectionCalc.TSStrFi.Text & "]"
 
         ' If any of these is blank, the narrow-axis results are left unchanged.
-        If DeflectionCalc.NS_MOI_mm.Text <> "" And DeflectionCalc.CLoadN.Text <> "" And DeflectionCalc.LengthProm.Text <> "" Then
+        If DeflectionCalc.NS_MOI_mm.Text <> "" And DeflectionCalc.LengthProm.Text <> "" Then
             If DeflectionCalc.CLoadN.Text <> "" Then
                 DeflectionCalc.NSFixedConStrm.Text = DeflectionCalc.CLoadN.Text * DeflectionCalc.LengthProm.Text * (DeflectionCalc.Narrow.Text / 2) / (DeflectionCalc.NS_MOI_mm.Text * 10000)
             End If

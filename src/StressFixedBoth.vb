@@ -25,7 +25,7 @@ Module StressFixedBoth
 
 
         ' If any of these is blank, the narrow-axis results keep their previous text.
-        If DeflectionCalc.NS_MOI_mm.Text <> "" And DeflectionCalc.CLoadN.Text <> "" And DeflectionCalc.LengthProm.Text <> "" Then
+        If DeflectionCalc.NS_MOI_mm.Text <> "" And DeflectionCalc.LengthProm.Text <> "" Then
             If DeflectionCalc.CLoadN.Text <> "" Then
                 DeflectionCalc.NSFixedBConStrm.Text = DeflectionCalc.CLoadN.Text * DeflectionCalc.LengthProm.Text / 8 * (DeflectionCalc.Narrow.Text / 2) / (DeflectionCalc.NS_MOI_mm.Text * 10000)
             End If

@@ -28,9 +28,8 @@ Module StressSupported
 
         DeflectionCalc.CombineStrTS.Text = DeflectionCalc.TSStrSm.Text & " [" & DeflectionCalc.TSStrSi.Text & "]"
 
-        ' All narrow-axis results keep their old text when the narrow MOI, the point load or the
-        ' length is blank.
-        If DeflectionCalc.NS_MOI_mm.Text = "" OrElse (DeflectionCalc.CLoadN.Text = "" Or DeflectionCalc.LengthProm.Text = "") Then
+        ' All narrow-axis results keep their old text when the narrow MOI or the length is blank.
+        If DeflectionCalc.NS_MOI_mm.Text = "" OrElse DeflectionCalc.LengthProm.Text = "" Then
         Else
             If DeflectionCalc.CLoadN.Text = "" Then
             Else

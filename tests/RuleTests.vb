@@ -1,6 +1,6 @@
 ''' <summary>
-''' The rules that the jobs rest on: load units, what an unlisted unit or an empty entry leaves,
-''' the narrow side's guard and the shorter stock lengths.
+''' The rules that the jobs rest on: load units, what an unlisted unit or an empty entry leaves
+''' and the shorter stock lengths.
 ''' </summary>
 Public Class RuleTests
 
@@ -45,23 +45,6 @@ Public Class RuleTests
         Assert.Equal("5000", form.CLoadN.Text)
         form.CLoad.Text = ""
         Assert.Equal("5000", form.CLoadN.Text)
-    End Sub
-
-    <Fact>
-    Public Sub TheNarrowSideIsLeftAloneWhileThePointLoadIsBlank()
-        Dim form = Enter("10-080", "1000", "mm")
-        form.CLoad.Text = "5000"
-        form.CLoadUOM.Text = "N"
-        form.ULoad.Text = "1000"
-        form.ULoadUOM.Text = "N/m"
-        Dim narrow = {form.CombineNS, form.CombineNF, form.CombineNFB, form.CombineStrNS, form.CombineStrNF, form.CombineStrNFB}
-        Dim before = narrow.Select(Function(box) box.Text).ToArray()
-        Dim tallBefore = form.CombineTS.Text
-
-        form.CLoadN.Text = ""
-        form.ULoad.Text = "2000"
-        Assert.NotEqual(tallBefore, form.CombineTS.Text)
-        Assert.Equal(before, narrow.Select(Function(box) box.Text).ToArray())
     End Sub
 
     <Fact>
