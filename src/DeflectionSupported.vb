@@ -45,7 +45,7 @@ Module DeflectionSupported
             DeflectionCalc.NSBeamDefm.Text = FormatNumber(0.013020833333333334 * (CDbl(DeflectionCalc.TotalWeight.Text) * CDbl(DeflectionCalc.LengthProm.Text) * CDbl(DeflectionCalc.LengthProm.Text) * CDbl(DeflectionCalc.LengthProm.Text)) / (70000 * CDbl(DeflectionCalc.NS_MOI_mm.Text) * 10000), 2, , , TriState.False)
 
             '####### This section performs the calculation for the uniform load: 5wL^4/384EI
-            If DeflectionCalc.ULoadtoN.Text <> "" Then
+            If DeflectionCalc.ULoadNm.Text <> "" Then
                 DeflectionCalc.NSSupportUniDefm.Text = FormatNumber(0.013020833333333334 * (CDbl(DeflectionCalc.ULoadNm.Text) * CDbl(DeflectionCalc.LengthProm.Text) * CDbl(DeflectionCalc.LengthProm.Text) * CDbl(DeflectionCalc.LengthProm.Text)) / (70000 * CDbl(DeflectionCalc.NS_MOI_mm.Text) * 10000), 2, , , TriState.False)
             End If
 
