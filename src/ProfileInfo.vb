@@ -649,7 +649,7 @@ Module ProfileInfo
             DeflectionCalc.TS_MOI_mm.Text = FormatNumber((13), 2)
             DeflectionCalc.NS_MOI_mm.Text = 3.62
             DeflectionCalc.ProWeightmm.Text = 1.41
-            DeflectionCalc.Tall.Text = 50
+            DeflectionCalc.Tall.Text = 51
             DeflectionCalc.Narrow.Text = 25
             DeflectionCalc.ExtLength.Text = 6000
             ShowNarrow()
