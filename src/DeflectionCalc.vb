@@ -41,8 +41,10 @@ Public Class DeflectionCalc
         ' A length unit must be chosen before any load can be entered.
         Load.Enabled = True
         ProfileCalcs.ProfileUnitofMeasure()
-        TotalWeight.Text = ProWeightmm.Text * 0.001 * LengthProm.Text * 9.81
-        TotalWeightStr.Text = ProWeightmm.Text * 0.001 * 9.81
+        If LengthProm.Text <> "" Then
+            TotalWeight.Text = ProWeightmm.Text * 0.001 * LengthProm.Text * 9.81
+            TotalWeightStr.Text = ProWeightmm.Text * 0.001 * 9.81
+        End If
         If ULoad.Text <> "" And ULoadUOM.Text <> "" Then
             ULoadNm.Text = ULoadtoN.Text * LengthProm.Text
         End If
