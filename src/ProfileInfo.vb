@@ -118,7 +118,7 @@ Module ProfileInfo
             DeflectionCalc.ProfileCallout.Text = "Profile 16x80 Standard"
             DeflectionCalc.TS_MOI_mm.Text = 50.72
             DeflectionCalc.NS_MOI_mm.Text = 2.22
-            DeflectionCalc.ProWeightmm.Text = FormatNumber((2.2), 2)
+            DeflectionCalc.ProWeightmm.Text = FormatNumber(2.2, 2)
             DeflectionCalc.Tall.Text = 80
             DeflectionCalc.Narrow.Text = 16
             DeflectionCalc.ExtLength.Text = 6000
@@ -165,7 +165,7 @@ Module ProfileInfo
             ' 2.0.
             DeflectionCalc.ProfileCallout.Text = "Profile 1.5x1.5 Standard"
             DeflectionCalc.TS_MOI_mm.Text = 8.49
-            DeflectionCalc.ProWeightmm.Text = FormatNumber((1.7), 2)
+            DeflectionCalc.ProWeightmm.Text = FormatNumber(1.7, 2)
             DeflectionCalc.Tall.Text = 38
             DeflectionCalc.ExtLength.Text = 6000
             HideNarrow()
@@ -261,7 +261,7 @@ Module ProfileInfo
         If DeflectionCalc.ProfilePartNo.Text = "10-161" Then
             DeflectionCalc.ProfileCallout.Text = "Profile 16x160"
             ' FormatNumber keeps two decimals here, so this shows "289.10" rather than "289.1".
-            DeflectionCalc.TS_MOI_mm.Text = FormatNumber((289.1), 2)
+            DeflectionCalc.TS_MOI_mm.Text = FormatNumber(289.1, 2)
             DeflectionCalc.NS_MOI_mm.Text = 3.73
             DeflectionCalc.ProWeightmm.Text = 3.45
             DeflectionCalc.Tall.Text = 160
@@ -275,7 +275,7 @@ Module ProfileInfo
             DeflectionCalc.ProfileCallout.Text = "Profile 40x160 Standard"
             DeflectionCalc.TS_MOI_mm.Text = 368.96
             DeflectionCalc.NS_MOI_mm.Text = 32.84
-            DeflectionCalc.ProWeightmm.Text = FormatNumber((5.8), 2)
+            DeflectionCalc.ProWeightmm.Text = FormatNumber(5.8, 2)
             DeflectionCalc.Tall.Text = 160
             DeflectionCalc.Narrow.Text = 40
             DeflectionCalc.ExtLength.Text = 6000
@@ -361,7 +361,7 @@ Module ProfileInfo
         If DeflectionCalc.ProfilePartNo.Text = "10-680" Then
             DeflectionCalc.ProfileCallout.Text = "Profile 40x80 Light"
             DeflectionCalc.TS_MOI_mm.Text = 58.78
-            DeflectionCalc.NS_MOI_mm.Text = FormatNumber((15.3), 2)
+            DeflectionCalc.NS_MOI_mm.Text = FormatNumber(15.3, 2)
             DeflectionCalc.ProWeightmm.Text = 2.46
             DeflectionCalc.Tall.Text = 80
             DeflectionCalc.Narrow.Text = 40
@@ -473,7 +473,7 @@ Module ProfileInfo
         If DeflectionCalc.ProfilePartNo.Text = "11-140" Then
             DeflectionCalc.ProfileCallout.Text = "Profile 40x160 Heavy"
             DeflectionCalc.TS_MOI_mm.Text = 738.07
-            DeflectionCalc.NS_MOI_mm.Text = FormatNumber((53.1), 2)
+            DeflectionCalc.NS_MOI_mm.Text = FormatNumber(53.1, 2)
             DeflectionCalc.ProWeightmm.Text = 8.72
             DeflectionCalc.Tall.Text = 160
             DeflectionCalc.Narrow.Text = 40
@@ -485,7 +485,7 @@ Module ProfileInfo
         If DeflectionCalc.ProfilePartNo.Text = "11-1515" Then
             DeflectionCalc.ProfileCallout.Text = "Profile 1.5x1.5 Heavy"
             DeflectionCalc.TS_MOI_mm.Text = 11.24
-            DeflectionCalc.ProWeightmm.Text = FormatNumber((2.1), 2)
+            DeflectionCalc.ProWeightmm.Text = FormatNumber(2.1, 2)
             DeflectionCalc.Tall.Text = 38
             DeflectionCalc.ExtLength.Text = 6000
             HideNarrow()
@@ -495,7 +495,7 @@ Module ProfileInfo
         If DeflectionCalc.ProfilePartNo.Text = "11-1530" Then
             DeflectionCalc.ProfileCallout.Text = "Profile 1.5x3.0 Heavy"
             DeflectionCalc.TS_MOI_mm.Text = 78.79
-            DeflectionCalc.NS_MOI_mm.Text = FormatNumber((21.1), 2)
+            DeflectionCalc.NS_MOI_mm.Text = FormatNumber(21.1, 2)
             DeflectionCalc.ProWeightmm.Text = 3.72
             DeflectionCalc.Tall.Text = 76
             DeflectionCalc.Narrow.Text = 38
@@ -562,7 +562,7 @@ Module ProfileInfo
         If DeflectionCalc.ProfilePartNo.Text = "12-030" Then
             DeflectionCalc.ProfileCallout.Text = "Profile 30x30"
             DeflectionCalc.TS_MOI_mm.Text = 3.15
-            DeflectionCalc.ProWeightmm.Text = FormatNumber((0.9), 2)
+            DeflectionCalc.ProWeightmm.Text = FormatNumber(0.9, 2)
             DeflectionCalc.Tall.Text = 30
             DeflectionCalc.ExtLength.Text = 6000
             HideNarrow()
@@ -582,7 +582,7 @@ Module ProfileInfo
         If DeflectionCalc.ProfilePartNo.Text = "12-034" Then
             DeflectionCalc.ProfileCallout.Text = "Profile 30x30 Corner"
             DeflectionCalc.TS_MOI_mm.Text = 3.51
-            DeflectionCalc.ProWeightmm.Text = FormatNumber((1), 2)
+            DeflectionCalc.ProWeightmm.Text = FormatNumber(1, 2)
             DeflectionCalc.Tall.Text = 30
             DeflectionCalc.ExtLength.Text = 6000
             HideNarrow()
@@ -613,7 +613,7 @@ Module ProfileInfo
         If DeflectionCalc.ProfilePartNo.Text = "12-056" Then
             DeflectionCalc.ProfileCallout.Text = "Profile 56x56"
             DeflectionCalc.TS_MOI_mm.Text = 30.44
-            DeflectionCalc.ProWeightmm.Text = FormatNumber((2.4), 2)
+            DeflectionCalc.ProWeightmm.Text = FormatNumber(2.4, 2)
             DeflectionCalc.Tall.Text = 56
             DeflectionCalc.ExtLength.Text = 6000
             HideNarrow()
@@ -622,7 +622,7 @@ Module ProfileInfo
 
         If DeflectionCalc.ProfilePartNo.Text = "12-060" Then
             DeflectionCalc.ProfileCallout.Text = "Profile 30x60"
-            DeflectionCalc.TS_MOI_mm.Text = FormatNumber((21.2), 2)
+            DeflectionCalc.TS_MOI_mm.Text = FormatNumber(21.2, 2)
             DeflectionCalc.NS_MOI_mm.Text = 6.12
             DeflectionCalc.ProWeightmm.Text = 1.68
             DeflectionCalc.Tall.Text = 60
@@ -646,7 +646,7 @@ Module ProfileInfo
             DeflectionCalc.ProfileCallout.Text = "Profile 1x2"
             ' A whole number needs FormatNumber to show decimals at all: 13 alone would show "13",
             ' and this gives "13.00".
-            DeflectionCalc.TS_MOI_mm.Text = FormatNumber((13), 2)
+            DeflectionCalc.TS_MOI_mm.Text = FormatNumber(13, 2)
             DeflectionCalc.NS_MOI_mm.Text = 3.62
             DeflectionCalc.ProWeightmm.Text = 1.41
             DeflectionCalc.Tall.Text = 51
@@ -703,7 +703,7 @@ Module ProfileInfo
         If DeflectionCalc.ProfilePartNo.Text = "12-1530" Then
             DeflectionCalc.ProfileCallout.Text = "Profile 1.5x3.0 Light"
             DeflectionCalc.TS_MOI_mm.Text = 49.63
-            DeflectionCalc.NS_MOI_mm.Text = FormatNumber((13.1), 2)
+            DeflectionCalc.NS_MOI_mm.Text = FormatNumber(13.1, 2)
             DeflectionCalc.ProWeightmm.Text = 2.28
             DeflectionCalc.Tall.Text = 76
             DeflectionCalc.Narrow.Text = 38
@@ -725,7 +725,7 @@ Module ProfileInfo
         If DeflectionCalc.ProfilePartNo.Text = "12-228" Then
             DeflectionCalc.ProfileCallout.Text = "Profile 28x28 Corner"
             DeflectionCalc.TS_MOI_mm.Text = 2.69
-            DeflectionCalc.ProWeightmm.Text = FormatNumber((0.9), 2)
+            DeflectionCalc.ProWeightmm.Text = FormatNumber(0.9, 2)
             DeflectionCalc.Tall.Text = 28
             DeflectionCalc.ExtLength.Text = 6000
             HideNarrow()
@@ -735,7 +735,7 @@ Module ProfileInfo
         If DeflectionCalc.ProfilePartNo.Text = "12-328" Then
             DeflectionCalc.ProfileCallout.Text = "Profile 28x28 Bi-Slot Mid-Frame"
             DeflectionCalc.TS_MOI_mm.Text = 2.41
-            DeflectionCalc.ProWeightmm.Text = FormatNumber((0.9), 2)
+            DeflectionCalc.ProWeightmm.Text = FormatNumber(0.9, 2)
             DeflectionCalc.Tall.Text = 28
             DeflectionCalc.ExtLength.Text = 6000
             HideNarrow()
@@ -768,7 +768,7 @@ Module ProfileInfo
 
         If DeflectionCalc.ProfilePartNo.Text = "12-728" Then
             DeflectionCalc.ProfileCallout.Text = "Profile 28x56 Quad-Slot"
-            DeflectionCalc.TS_MOI_mm.Text = FormatNumber((17.1), 2)
+            DeflectionCalc.TS_MOI_mm.Text = FormatNumber(17.1, 2)
             DeflectionCalc.NS_MOI_mm.Text = 5.23
             DeflectionCalc.ProWeightmm.Text = 1.62
             DeflectionCalc.Tall.Text = 56
