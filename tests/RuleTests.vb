@@ -1,6 +1,6 @@
 ''' <summary>
-''' The rules that the jobs rest on: load units, what an unlisted unit or an empty entry leaves
-''' and the shorter stock lengths.
+''' The rules that the main window's results rest on: load units, what an unlisted unit or an
+''' empty entry leaves and the shorter stock lengths.
 ''' </summary>
 Public Class RuleTests
 
