@@ -4,7 +4,7 @@ Public Class DeflectionCalc
         ProfileLength.Enabled = True
         ProfileReset.ResetPro()
         ProfileInfo.InfoProfile()
-        If ProUOM.Text <> "" Then
+        If ProUOM.Text <> "" And LengthProm.Text <> "" Then
             ' The profile weight is in kg/m, and 0.001 turns it into kg per unit of LengthProm.
             ' Then 9.81 gives newtons, so 1.5 kg/m at 2000 gives 1.5 × 0.001 × 2000 × 9.81 =
             ' 29.43. Both texts are converted to numbers implicitly, so they must hold numeric
